@@ -1,0 +1,253 @@
+Imports System.Windows.Forms
+
+Public Class Form1
+    ''' <summary>
+    ''' opN keeps the left operand as display text. It is parsed only when = is pressed.
+    ''' </summary>
+    Dim opN As String = "N"
+    Dim opO As String
+    ''' <summary>
+    ''' When True, the next digit replaces the display instead of appending to it.
+    ''' </summary>
+    Dim rint As Boolean = False
+    ''' <summary>
+    ''' When True, the display already has a decimal point, so the "." key is ignored.
+    ''' </summary>
+    Dim dUsed As Boolean = False
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        ' ShowDialog is modal, so this form takes no input until the dialog closes.
+        CMenu.ShowDialog()
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        ' Clear leaves opN and opO untouched, so a later = still applies the last operator.
+        a.Text = "0"
+        dUsed = False
+        rint = False
+    End Sub
+
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        Try
+            ' This is backspace. Any text of one character or less falls to the Else branch and
+            ' becomes "0". Dropping a trailing "." also clears dUsed so a point can be typed
+            ' again. For example, "12." becomes "12" and "7" becomes "0".
+            If a.Text <> "" And a.Text <> "." And a.Text <> "0" And a.Text <> "1" And a.Text <> "2" And a.Text <> "3" And a.Text <> "4" And a.Text <> "5" And a.Text <> "6" And a.Text <> "7" And a.Text <> "8" And a.Text <> "9" And a.Text.EndsWith(".") Then
+                a.Text = a.Text.Substring(0, a.Text.Length - 1)
+                dUsed = False
+            ElseIf a.Text <> "" And a.Text <> "." And a.Text <> "0" And a.Text <> "1" And a.Text <> "2" And a.Text <> "3" And a.Text <> "4" And a.Text <> "5" And a.Text <> "6" And a.Text <> "7" And a.Text <> "8" And a.Text <> "9" Then
+                a.Text = a.Text.Substring(0, a.Text.Length - 1)
+            Else
+                a.Text = "0"
+                rint = False
+                dUsed = False
+            End If
+        Catch Ex As Exception
+            MessageBox.Show("An error occured.")
+        End Try
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' A lone "0" is replaced rather than appended, so numbers never gain a leading zero.
+        If rint = True Then
+            a.Text = "1"
+        Else
+            If a.Text = "0" Then
+                a.Text = "1"
+            Else
+                a.Text = a.Text + "1"
+            End If
+        End If
+        rint = False
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If rint = True Then
+            a.Text = "2"
+        Else
+            If a.Text = "0" Then
+                a.Text = "2"
+            Else
+                a.Text = a.Text + "2"
+            End If
+        End If
+        rint = False
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        If rint = True Then
+            a.Text = "3"
+        Else
+            If a.Text = "0" Then
+                a.Text = "3"
+            Else
+                a.Text = a.Text + "3"
+            End If
+        End If
+        rint = False
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If rint = True Then
+            a.Text = "0"
+        Else
+            If a.Text = "0" Then
+                a.Text = "0"
+            Else
+                a.Text = a.Text + "0"
+            End If
+        End If
+        rint = False
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        If rint = True Then
+            a.Text = "4"
+        Else
+            If a.Text = "0" Then
+                a.Text = "4"
+            Else
+                a.Text = a.Text + "4"
+            End If
+        End If
+        rint = False
+    End Sub
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        If rint = True Then
+            a.Text = "5"
+        Else
+            If a.Text = "0" Then
+                a.Text = "5"
+            Else
+                a.Text = a.Text + "5"
+            End If
+        End If
+        rint = False
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        If rint = True Then
+            a.Text = "6"
+        Else
+            If a.Text = "0" Then
+                a.Text = "6"
+            Else
+                a.Text = a.Text + "6"
+            End If
+        End If
+        rint = False
+    End Sub
+
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        If rint = True Then
+            a.Text = "7"
+        Else
+            If a.Text = "0" Then
+                a.Text = "7"
+            Else
+                a.Text = a.Text + "7"
+            End If
+        End If
+        rint = False
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        If rint = True Then
+            a.Text = "8"
+        Else
+            If a.Text = "0" Then
+                a.Text = "8"
+            Else
+                a.Text = a.Text + "8"
+            End If
+        End If
+        rint = False
+    End Sub
+
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        If rint = True Then
+            a.Text = "9"
+        Else
+            If a.Text = "0" Then
+                a.Text = "9"
+            Else
+                a.Text = a.Text + "9"
+            End If
+        End If
+        rint = False
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If dUsed = True Then
+        Else
+            If rint = True Then
+                a.Text = "."
+            Else
+                a.Text = a.Text + "."
+            End If
+        End If
+        dUsed = True
+        rint = False
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        ' Only one pending operation is kept. Another operator key overwrites opN and opO with the
+        ' current display.
+        opN = a.Text
+        opO = "+"
+        rint = True
+        dUsed = False
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Try
+            ' The display is the right operand and opN is the left one. Until an operator is
+            ' pressed, opN still holds "N", which CDec cannot convert, so = shows the error
+            ' message.
+            Dim inp1 As Decimal = CDec(a.Text)
+            Dim inp2 As Decimal = CDec(opN)
+            If opO = "+" Then
+                ' The Decimal result is implicitly converted back to text for the display. For
+                ' example, opN "10", operator "-" and display "4" give "6".
+                a.Text = inp2 + inp1
+                rint = False
+            ElseIf opO = "-" Then
+                a.Text = inp2 - inp1
+                rint = False
+            ElseIf opO = "*" Then
+                a.Text = inp2 * inp1
+                rint = False
+            ElseIf opO = "/" Then
+                ' Decimal division by zero throws, as does any overflow, so both end in the Catch
+                ' below.
+                a.Text = inp2 / inp1
+                rint = False
+            End If
+            dUsed = False
+        Catch ex As Exception
+            MessageBox.Show("An error occured. Please try again. If that doesn't resolve the issue, try restarting the app by ending the app by Task Manager and restarting it. If it is still not fixed, please contact Sample Software at support@samplesoftware.example")
+        End Try
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        opN = a.Text
+        opO = "-"
+        rint = True
+        dUsed = False
+
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        opN = a.Text
+        opO = "*"
+        rint = True
+        dUsed = False
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        opN = a.Text
+        opO = "/"
+        rint = True
+        dUsed = False
+    End Sub
+End Class
