@@ -210,18 +210,18 @@ Public Class Form1
                 ' The Decimal result is implicitly converted back to text for the display. For
                 ' example, opN "10", operator "-" and display "4" give "6".
                 a.Text = inp2 + inp1
-                rint = False
+                rint = True
             ElseIf opO = "-" Then
                 a.Text = inp2 - inp1
-                rint = False
+                rint = True
             ElseIf opO = "*" Then
                 a.Text = inp2 * inp1
-                rint = False
+                rint = True
             ElseIf opO = "/" Then
                 ' Decimal division by zero throws, as does any overflow, so both end in the Catch
                 ' below.
                 a.Text = inp2 / inp1
-                rint = False
+                rint = True
             End If
             dUsed = False
         Catch ex As Exception

@@ -60,7 +60,8 @@ Public Class Form1Tests
     Public Sub OperatorsAndEqualsGiveTheResult()
         Using form As Form = Start()
             For Each row As String() In {New String() {"1 2 . 5 * 4 =", "50.0"}, New String() {"C 1 0 - 4 =", "6"},
-                                         New String() {"C 7 + 8 =", "15"}, New String() {"C 9 / 2 =", "4.5"}}
+                                         New String() {"C 7 + 8 =", "15"}, New String() {"C 9 / 2 =", "4.5"},
+                                         New String() {"2 * 3 =", "6"}}
                 Press(form, row(0))
                 Assert.Equal(row(1), Display(form))
             Next
