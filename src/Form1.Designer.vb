@@ -40,7 +40,7 @@ Partial Class Form1
         Me.Button14 = New System.Windows.Forms.Button
         Me.Button15 = New System.Windows.Forms.Button
         Me.Button16 = New System.Windows.Forms.Button
-        Me.a = New System.Windows.Forms.TextBox
+        Me.Display = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
         'Button1
@@ -252,18 +252,18 @@ Partial Class Form1
         Me.Button16.TabIndex = 22
         Me.Button16.Text = "/"
         '
-        'a
+        'Display
         '
-        Me.a.BackColor = System.Drawing.Color.Black
-        Me.a.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.a.Font = New System.Drawing.Font("Tahoma", 25.0!, System.Drawing.FontStyle.Regular)
-        Me.a.ForeColor = System.Drawing.Color.White
-        Me.a.Location = New System.Drawing.Point(4, 54)
-        Me.a.Name = "a"
-        Me.a.ReadOnly = True
-        Me.a.Size = New System.Drawing.Size(473, 62)
-        Me.a.TabIndex = 24
-        Me.a.Text = "0"
+        Me.Display.BackColor = System.Drawing.Color.Black
+        Me.Display.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.Display.Font = New System.Drawing.Font("Tahoma", 25.0!, System.Drawing.FontStyle.Regular)
+        Me.Display.ForeColor = System.Drawing.Color.White
+        Me.Display.Location = New System.Drawing.Point(4, 54)
+        Me.Display.Name = "Display"
+        Me.Display.ReadOnly = True
+        Me.Display.Size = New System.Drawing.Size(473, 62)
+        Me.Display.TabIndex = 24
+        Me.Display.Text = "0"
         '
         'Form1
         '
@@ -272,7 +272,7 @@ Partial Class Form1
         Me.BackColor = System.Drawing.Color.Black
         Me.ClientSize = New System.Drawing.Size(480, 800)
         Me.ControlBox = False
-        Me.Controls.Add(Me.a)
+        Me.Controls.Add(Me.Display)
         Me.Controls.Add(Me.Button16)
         Me.Controls.Add(Me.Button15)
         Me.Controls.Add(Me.Button14)
@@ -320,7 +320,7 @@ Partial Class Form1
     Friend WithEvents Button14 As System.Windows.Forms.Button
     Friend WithEvents Button15 As System.Windows.Forms.Button
     Friend WithEvents Button16 As System.Windows.Forms.Button
-    Friend WithEvents a As System.Windows.Forms.TextBox
+    Friend WithEvents Display As System.Windows.Forms.TextBox
 
     Private mainMenu1 As System.Windows.Forms.MainMenu
 End Class

@@ -21,7 +21,7 @@ Public Class Form1
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         ' Clear leaves opN and opO untouched, so a later = still applies the last operator.
-        a.Text = "0"
+        Display.Text = "0"
         dUsed = False
         rint = False
     End Sub
@@ -31,13 +31,13 @@ Public Class Form1
             ' This is backspace. Any text of one character or less falls to the Else branch and
             ' becomes "0". Dropping a trailing "." also clears dUsed so a point can be typed
             ' again. For example, "12." becomes "12" and "7" becomes "0".
-            If a.Text <> "" And a.Text <> "." And a.Text <> "0" And a.Text <> "1" And a.Text <> "2" And a.Text <> "3" And a.Text <> "4" And a.Text <> "5" And a.Text <> "6" And a.Text <> "7" And a.Text <> "8" And a.Text <> "9" And a.Text.EndsWith(".") Then
-                a.Text = a.Text.Substring(0, a.Text.Length - 1)
+            If Display.Text <> "" And Display.Text <> "." And Display.Text <> "0" And Display.Text <> "1" And Display.Text <> "2" And Display.Text <> "3" And Display.Text <> "4" And Display.Text <> "5" And Display.Text <> "6" And Display.Text <> "7" And Display.Text <> "8" And Display.Text <> "9" And Display.Text.EndsWith(".") Then
+                Display.Text = Display.Text.Substring(0, Display.Text.Length - 1)
                 dUsed = False
-            ElseIf a.Text <> "" And a.Text <> "." And a.Text <> "0" And a.Text <> "1" And a.Text <> "2" And a.Text <> "3" And a.Text <> "4" And a.Text <> "5" And a.Text <> "6" And a.Text <> "7" And a.Text <> "8" And a.Text <> "9" Then
-                a.Text = a.Text.Substring(0, a.Text.Length - 1)
+            ElseIf Display.Text <> "" And Display.Text <> "." And Display.Text <> "0" And Display.Text <> "1" And Display.Text <> "2" And Display.Text <> "3" And Display.Text <> "4" And Display.Text <> "5" And Display.Text <> "6" And Display.Text <> "7" And Display.Text <> "8" And Display.Text <> "9" Then
+                Display.Text = Display.Text.Substring(0, Display.Text.Length - 1)
             Else
-                a.Text = "0"
+                Display.Text = "0"
                 rint = False
                 dUsed = False
             End If
@@ -49,12 +49,12 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' A lone "0" is replaced rather than appended, so numbers never gain a leading zero.
         If rint = True Then
-            a.Text = "1"
+            Display.Text = "1"
         Else
-            If a.Text = "0" Then
-                a.Text = "1"
+            If Display.Text = "0" Then
+                Display.Text = "1"
             Else
-                a.Text = a.Text + "1"
+                Display.Text = Display.Text + "1"
             End If
         End If
         rint = False
@@ -62,12 +62,12 @@ Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If rint = True Then
-            a.Text = "2"
+            Display.Text = "2"
         Else
-            If a.Text = "0" Then
-                a.Text = "2"
+            If Display.Text = "0" Then
+                Display.Text = "2"
             Else
-                a.Text = a.Text + "2"
+                Display.Text = Display.Text + "2"
             End If
         End If
         rint = False
@@ -75,12 +75,12 @@ Public Class Form1
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If rint = True Then
-            a.Text = "3"
+            Display.Text = "3"
         Else
-            If a.Text = "0" Then
-                a.Text = "3"
+            If Display.Text = "0" Then
+                Display.Text = "3"
             Else
-                a.Text = a.Text + "3"
+                Display.Text = Display.Text + "3"
             End If
         End If
         rint = False
@@ -88,12 +88,12 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If rint = True Then
-            a.Text = "0"
+            Display.Text = "0"
         Else
-            If a.Text = "0" Then
-                a.Text = "0"
+            If Display.Text = "0" Then
+                Display.Text = "0"
             Else
-                a.Text = a.Text + "0"
+                Display.Text = Display.Text + "0"
             End If
         End If
         rint = False
@@ -101,12 +101,12 @@ Public Class Form1
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         If rint = True Then
-            a.Text = "4"
+            Display.Text = "4"
         Else
-            If a.Text = "0" Then
-                a.Text = "4"
+            If Display.Text = "0" Then
+                Display.Text = "4"
             Else
-                a.Text = a.Text + "4"
+                Display.Text = Display.Text + "4"
             End If
         End If
         rint = False
@@ -114,12 +114,12 @@ Public Class Form1
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         If rint = True Then
-            a.Text = "5"
+            Display.Text = "5"
         Else
-            If a.Text = "0" Then
-                a.Text = "5"
+            If Display.Text = "0" Then
+                Display.Text = "5"
             Else
-                a.Text = a.Text + "5"
+                Display.Text = Display.Text + "5"
             End If
         End If
         rint = False
@@ -127,12 +127,12 @@ Public Class Form1
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         If rint = True Then
-            a.Text = "6"
+            Display.Text = "6"
         Else
-            If a.Text = "0" Then
-                a.Text = "6"
+            If Display.Text = "0" Then
+                Display.Text = "6"
             Else
-                a.Text = a.Text + "6"
+                Display.Text = Display.Text + "6"
             End If
         End If
         rint = False
@@ -140,12 +140,12 @@ Public Class Form1
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         If rint = True Then
-            a.Text = "7"
+            Display.Text = "7"
         Else
-            If a.Text = "0" Then
-                a.Text = "7"
+            If Display.Text = "0" Then
+                Display.Text = "7"
             Else
-                a.Text = a.Text + "7"
+                Display.Text = Display.Text + "7"
             End If
         End If
         rint = False
@@ -153,12 +153,12 @@ Public Class Form1
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         If rint = True Then
-            a.Text = "8"
+            Display.Text = "8"
         Else
-            If a.Text = "0" Then
-                a.Text = "8"
+            If Display.Text = "0" Then
+                Display.Text = "8"
             Else
-                a.Text = a.Text + "8"
+                Display.Text = Display.Text + "8"
             End If
         End If
         rint = False
@@ -166,12 +166,12 @@ Public Class Form1
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         If rint = True Then
-            a.Text = "9"
+            Display.Text = "9"
         Else
-            If a.Text = "0" Then
-                a.Text = "9"
+            If Display.Text = "0" Then
+                Display.Text = "9"
             Else
-                a.Text = a.Text + "9"
+                Display.Text = Display.Text + "9"
             End If
         End If
         rint = False
@@ -181,9 +181,9 @@ Public Class Form1
         If dUsed = True Then
         Else
             If rint = True Then
-                a.Text = "."
+                Display.Text = "."
             Else
-                a.Text = a.Text + "."
+                Display.Text = Display.Text + "."
             End If
         End If
         dUsed = True
@@ -193,7 +193,7 @@ Public Class Form1
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' Only one pending operation is kept. Another operator key overwrites opN and opO with the
         ' current display.
-        opN = a.Text
+        opN = Display.Text
         opO = "+"
         rint = True
         dUsed = False
@@ -204,23 +204,23 @@ Public Class Form1
             ' The display is the right operand and opN is the left one. Until an operator is
             ' pressed, opN still holds "N", which CDec cannot convert, so = shows the error
             ' message.
-            Dim inp1 As Decimal = CDec(a.Text)
+            Dim inp1 As Decimal = CDec(Display.Text)
             Dim inp2 As Decimal = CDec(opN)
             If opO = "+" Then
                 ' The Decimal result is implicitly converted back to text for the display. For
                 ' example, opN "10", operator "-" and display "4" give "6".
-                a.Text = inp2 + inp1
+                Display.Text = inp2 + inp1
                 rint = True
             ElseIf opO = "-" Then
-                a.Text = inp2 - inp1
+                Display.Text = inp2 - inp1
                 rint = True
             ElseIf opO = "*" Then
-                a.Text = inp2 * inp1
+                Display.Text = inp2 * inp1
                 rint = True
             ElseIf opO = "/" Then
                 ' Decimal division by zero throws, as does any overflow, so both end in the Catch
                 ' below.
-                a.Text = inp2 / inp1
+                Display.Text = inp2 / inp1
                 rint = True
             End If
             dUsed = False
@@ -230,7 +230,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        opN = a.Text
+        opN = Display.Text
         opO = "-"
         rint = True
         dUsed = False
@@ -238,14 +238,14 @@ Public Class Form1
     End Sub
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
-        opN = a.Text
+        opN = Display.Text
         opO = "*"
         rint = True
         dUsed = False
     End Sub
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
-        opN = a.Text
+        opN = Display.Text
         opO = "/"
         rint = True
         dUsed = False

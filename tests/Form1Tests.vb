@@ -19,7 +19,7 @@ Public Class Form1Tests
     End Sub
 
     Private Shared Function Display(ByVal form As Form) As String
-        Return form.Controls("a").Text
+        Return form.Controls("Display").Text
     End Function
 
     ' A timer started before the key answers the dialog that the key opens: it presses the named
