@@ -19,31 +19,31 @@ Partial Class CMenu
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.BackButton = New System.Windows.Forms.Button
+        Me.ExitButton = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
-        'Button1
+        'BackButton
         '
-        Me.Button1.BackColor = System.Drawing.Color.Gray
-        Me.Button1.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button1.ForeColor = System.Drawing.Color.White
-        Me.Button1.Location = New System.Drawing.Point(4, 4)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(236, 115)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "Back"
+        Me.BackButton.BackColor = System.Drawing.Color.Gray
+        Me.BackButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.BackButton.ForeColor = System.Drawing.Color.White
+        Me.BackButton.Location = New System.Drawing.Point(4, 4)
+        Me.BackButton.Name = "BackButton"
+        Me.BackButton.Size = New System.Drawing.Size(236, 115)
+        Me.BackButton.TabIndex = 0
+        Me.BackButton.Text = "Back"
         '
-        'Button2
+        'ExitButton
         '
-        Me.Button2.BackColor = System.Drawing.Color.Gray
-        Me.Button2.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button2.ForeColor = System.Drawing.Color.White
-        Me.Button2.Location = New System.Drawing.Point(246, 4)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(231, 115)
-        Me.Button2.TabIndex = 1
-        Me.Button2.Text = "Exit"
+        Me.ExitButton.BackColor = System.Drawing.Color.Gray
+        Me.ExitButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.ExitButton.ForeColor = System.Drawing.Color.White
+        Me.ExitButton.Location = New System.Drawing.Point(246, 4)
+        Me.ExitButton.Name = "ExitButton"
+        Me.ExitButton.Size = New System.Drawing.Size(231, 115)
+        Me.ExitButton.TabIndex = 1
+        Me.ExitButton.Text = "Exit"
         '
         'CMenu
         '
@@ -51,8 +51,8 @@ Partial Class CMenu
         Me.BackColor = System.Drawing.Color.Black
         Me.ClientSize = New System.Drawing.Size(480, 123)
         Me.ControlBox = False
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.ExitButton)
+        Me.Controls.Add(Me.BackButton)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "CMenu"
         Me.ShowInTaskbar = False
@@ -61,6 +61,6 @@ Partial Class CMenu
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents BackButton As System.Windows.Forms.Button
+    Friend WithEvents ExitButton As System.Windows.Forms.Button
 End Class

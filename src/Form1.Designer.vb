@@ -21,236 +21,236 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.mainMenu1 = New System.Windows.Forms.MainMenu
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
-        Me.Button3 = New System.Windows.Forms.Button
-        Me.Button4 = New System.Windows.Forms.Button
-        Me.Button5 = New System.Windows.Forms.Button
-        Me.Button6 = New System.Windows.Forms.Button
-        Me.Button7 = New System.Windows.Forms.Button
-        Me.Button8 = New System.Windows.Forms.Button
-        Me.Button9 = New System.Windows.Forms.Button
-        Me.Button10 = New System.Windows.Forms.Button
-        Me.Button11 = New System.Windows.Forms.Button
-        Me.Button12 = New System.Windows.Forms.Button
-        Me.Button13 = New System.Windows.Forms.Button
-        Me.Button17 = New System.Windows.Forms.Button
-        Me.Button18 = New System.Windows.Forms.Button
-        Me.Button19 = New System.Windows.Forms.Button
-        Me.Button14 = New System.Windows.Forms.Button
-        Me.Button15 = New System.Windows.Forms.Button
-        Me.Button16 = New System.Windows.Forms.Button
+        Me.OneButton = New System.Windows.Forms.Button
+        Me.ZeroButton = New System.Windows.Forms.Button
+        Me.TwoButton = New System.Windows.Forms.Button
+        Me.PointButton = New System.Windows.Forms.Button
+        Me.EqualsButton = New System.Windows.Forms.Button
+        Me.ThreeButton = New System.Windows.Forms.Button
+        Me.PlusButton = New System.Windows.Forms.Button
+        Me.FourButton = New System.Windows.Forms.Button
+        Me.EightButton = New System.Windows.Forms.Button
+        Me.SixButton = New System.Windows.Forms.Button
+        Me.FiveButton = New System.Windows.Forms.Button
+        Me.MinusButton = New System.Windows.Forms.Button
+        Me.TimesButton = New System.Windows.Forms.Button
+        Me.BackspaceButton = New System.Windows.Forms.Button
+        Me.NineButton = New System.Windows.Forms.Button
+        Me.SevenButton = New System.Windows.Forms.Button
+        Me.MenuButton = New System.Windows.Forms.Button
+        Me.ClearButton = New System.Windows.Forms.Button
+        Me.DivideButton = New System.Windows.Forms.Button
         Me.Display = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
-        'Button1
+        'OneButton
         '
-        Me.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button1.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button1.ForeColor = System.Drawing.Color.White
-        Me.Button1.Location = New System.Drawing.Point(4, 550)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(115, 115)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "1"
+        Me.OneButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.OneButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.OneButton.ForeColor = System.Drawing.Color.White
+        Me.OneButton.Location = New System.Drawing.Point(4, 550)
+        Me.OneButton.Name = "OneButton"
+        Me.OneButton.Size = New System.Drawing.Size(115, 115)
+        Me.OneButton.TabIndex = 0
+        Me.OneButton.Text = "1"
         '
-        'Button2
+        'ZeroButton
         '
-        Me.Button2.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button2.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button2.ForeColor = System.Drawing.Color.White
-        Me.Button2.Location = New System.Drawing.Point(4, 671)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(236, 115)
-        Me.Button2.TabIndex = 1
-        Me.Button2.Text = "0"
+        Me.ZeroButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.ZeroButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.ZeroButton.ForeColor = System.Drawing.Color.White
+        Me.ZeroButton.Location = New System.Drawing.Point(4, 671)
+        Me.ZeroButton.Name = "ZeroButton"
+        Me.ZeroButton.Size = New System.Drawing.Size(236, 115)
+        Me.ZeroButton.TabIndex = 1
+        Me.ZeroButton.Text = "0"
         '
-        'Button3
+        'TwoButton
         '
-        Me.Button3.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button3.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button3.ForeColor = System.Drawing.Color.White
-        Me.Button3.Location = New System.Drawing.Point(125, 550)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(115, 115)
-        Me.Button3.TabIndex = 2
-        Me.Button3.Text = "2"
+        Me.TwoButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.TwoButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.TwoButton.ForeColor = System.Drawing.Color.White
+        Me.TwoButton.Location = New System.Drawing.Point(125, 550)
+        Me.TwoButton.Name = "TwoButton"
+        Me.TwoButton.Size = New System.Drawing.Size(115, 115)
+        Me.TwoButton.TabIndex = 2
+        Me.TwoButton.Text = "2"
         '
-        'Button4
+        'PointButton
         '
-        Me.Button4.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button4.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button4.ForeColor = System.Drawing.Color.White
-        Me.Button4.Location = New System.Drawing.Point(246, 671)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(115, 115)
-        Me.Button4.TabIndex = 3
-        Me.Button4.Text = "."
+        Me.PointButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.PointButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.PointButton.ForeColor = System.Drawing.Color.White
+        Me.PointButton.Location = New System.Drawing.Point(246, 671)
+        Me.PointButton.Name = "PointButton"
+        Me.PointButton.Size = New System.Drawing.Size(115, 115)
+        Me.PointButton.TabIndex = 3
+        Me.PointButton.Text = "."
         '
-        'Button5
+        'EqualsButton
         '
-        Me.Button5.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Button5.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button5.ForeColor = System.Drawing.Color.White
-        Me.Button5.Location = New System.Drawing.Point(362, 671)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(115, 115)
-        Me.Button5.TabIndex = 4
-        Me.Button5.Text = "="
+        Me.EqualsButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.EqualsButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.EqualsButton.ForeColor = System.Drawing.Color.White
+        Me.EqualsButton.Location = New System.Drawing.Point(362, 671)
+        Me.EqualsButton.Name = "EqualsButton"
+        Me.EqualsButton.Size = New System.Drawing.Size(115, 115)
+        Me.EqualsButton.TabIndex = 4
+        Me.EqualsButton.Text = "="
         '
-        'Button6
+        'ThreeButton
         '
-        Me.Button6.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button6.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button6.ForeColor = System.Drawing.Color.White
-        Me.Button6.Location = New System.Drawing.Point(246, 550)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(115, 115)
-        Me.Button6.TabIndex = 5
-        Me.Button6.Text = "3"
+        Me.ThreeButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.ThreeButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.ThreeButton.ForeColor = System.Drawing.Color.White
+        Me.ThreeButton.Location = New System.Drawing.Point(246, 550)
+        Me.ThreeButton.Name = "ThreeButton"
+        Me.ThreeButton.Size = New System.Drawing.Size(115, 115)
+        Me.ThreeButton.TabIndex = 5
+        Me.ThreeButton.Text = "3"
         '
-        'Button7
+        'PlusButton
         '
-        Me.Button7.BackColor = System.Drawing.Color.Gray
-        Me.Button7.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button7.ForeColor = System.Drawing.Color.White
-        Me.Button7.Location = New System.Drawing.Point(362, 550)
-        Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(115, 115)
-        Me.Button7.TabIndex = 6
-        Me.Button7.Text = "+"
+        Me.PlusButton.BackColor = System.Drawing.Color.Gray
+        Me.PlusButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.PlusButton.ForeColor = System.Drawing.Color.White
+        Me.PlusButton.Location = New System.Drawing.Point(362, 550)
+        Me.PlusButton.Name = "PlusButton"
+        Me.PlusButton.Size = New System.Drawing.Size(115, 115)
+        Me.PlusButton.TabIndex = 6
+        Me.PlusButton.Text = "+"
         '
-        'Button8
+        'FourButton
         '
-        Me.Button8.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button8.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button8.ForeColor = System.Drawing.Color.White
-        Me.Button8.Location = New System.Drawing.Point(4, 429)
-        Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(115, 115)
-        Me.Button8.TabIndex = 7
-        Me.Button8.Text = "4"
+        Me.FourButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.FourButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.FourButton.ForeColor = System.Drawing.Color.White
+        Me.FourButton.Location = New System.Drawing.Point(4, 429)
+        Me.FourButton.Name = "FourButton"
+        Me.FourButton.Size = New System.Drawing.Size(115, 115)
+        Me.FourButton.TabIndex = 7
+        Me.FourButton.Text = "4"
         '
-        'Button9
+        'EightButton
         '
-        Me.Button9.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button9.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button9.ForeColor = System.Drawing.Color.White
-        Me.Button9.Location = New System.Drawing.Point(125, 308)
-        Me.Button9.Name = "Button9"
-        Me.Button9.Size = New System.Drawing.Size(115, 115)
-        Me.Button9.TabIndex = 8
-        Me.Button9.Text = "8"
+        Me.EightButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.EightButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.EightButton.ForeColor = System.Drawing.Color.White
+        Me.EightButton.Location = New System.Drawing.Point(125, 308)
+        Me.EightButton.Name = "EightButton"
+        Me.EightButton.Size = New System.Drawing.Size(115, 115)
+        Me.EightButton.TabIndex = 8
+        Me.EightButton.Text = "8"
         '
-        'Button10
+        'SixButton
         '
-        Me.Button10.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button10.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button10.ForeColor = System.Drawing.Color.White
-        Me.Button10.Location = New System.Drawing.Point(246, 429)
-        Me.Button10.Name = "Button10"
-        Me.Button10.Size = New System.Drawing.Size(115, 115)
-        Me.Button10.TabIndex = 9
-        Me.Button10.Text = "6"
+        Me.SixButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.SixButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.SixButton.ForeColor = System.Drawing.Color.White
+        Me.SixButton.Location = New System.Drawing.Point(246, 429)
+        Me.SixButton.Name = "SixButton"
+        Me.SixButton.Size = New System.Drawing.Size(115, 115)
+        Me.SixButton.TabIndex = 9
+        Me.SixButton.Text = "6"
         '
-        'Button11
+        'FiveButton
         '
-        Me.Button11.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button11.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button11.ForeColor = System.Drawing.Color.White
-        Me.Button11.Location = New System.Drawing.Point(125, 429)
-        Me.Button11.Name = "Button11"
-        Me.Button11.Size = New System.Drawing.Size(115, 115)
-        Me.Button11.TabIndex = 10
-        Me.Button11.Text = "5"
+        Me.FiveButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.FiveButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.FiveButton.ForeColor = System.Drawing.Color.White
+        Me.FiveButton.Location = New System.Drawing.Point(125, 429)
+        Me.FiveButton.Name = "FiveButton"
+        Me.FiveButton.Size = New System.Drawing.Size(115, 115)
+        Me.FiveButton.TabIndex = 10
+        Me.FiveButton.Text = "5"
         '
-        'Button12
+        'MinusButton
         '
-        Me.Button12.BackColor = System.Drawing.Color.Gray
-        Me.Button12.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button12.ForeColor = System.Drawing.Color.White
-        Me.Button12.Location = New System.Drawing.Point(362, 429)
-        Me.Button12.Name = "Button12"
-        Me.Button12.Size = New System.Drawing.Size(115, 115)
-        Me.Button12.TabIndex = 11
-        Me.Button12.Text = "-"
+        Me.MinusButton.BackColor = System.Drawing.Color.Gray
+        Me.MinusButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.MinusButton.ForeColor = System.Drawing.Color.White
+        Me.MinusButton.Location = New System.Drawing.Point(362, 429)
+        Me.MinusButton.Name = "MinusButton"
+        Me.MinusButton.Size = New System.Drawing.Size(115, 115)
+        Me.MinusButton.TabIndex = 11
+        Me.MinusButton.Text = "-"
         '
-        'Button13
+        'TimesButton
         '
-        Me.Button13.BackColor = System.Drawing.Color.Gray
-        Me.Button13.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button13.ForeColor = System.Drawing.Color.White
-        Me.Button13.Location = New System.Drawing.Point(362, 308)
-        Me.Button13.Name = "Button13"
-        Me.Button13.Size = New System.Drawing.Size(115, 115)
-        Me.Button13.TabIndex = 12
-        Me.Button13.Text = "*"
+        Me.TimesButton.BackColor = System.Drawing.Color.Gray
+        Me.TimesButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.TimesButton.ForeColor = System.Drawing.Color.White
+        Me.TimesButton.Location = New System.Drawing.Point(362, 308)
+        Me.TimesButton.Name = "TimesButton"
+        Me.TimesButton.Size = New System.Drawing.Size(115, 115)
+        Me.TimesButton.TabIndex = 12
+        Me.TimesButton.Text = "*"
         '
-        'Button17
+        'BackspaceButton
         '
-        Me.Button17.BackColor = System.Drawing.Color.Gray
-        Me.Button17.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button17.ForeColor = System.Drawing.Color.White
-        Me.Button17.Location = New System.Drawing.Point(4, 187)
-        Me.Button17.Name = "Button17"
-        Me.Button17.Size = New System.Drawing.Size(115, 115)
-        Me.Button17.TabIndex = 16
-        Me.Button17.Text = "<"
+        Me.BackspaceButton.BackColor = System.Drawing.Color.Gray
+        Me.BackspaceButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.BackspaceButton.ForeColor = System.Drawing.Color.White
+        Me.BackspaceButton.Location = New System.Drawing.Point(4, 187)
+        Me.BackspaceButton.Name = "BackspaceButton"
+        Me.BackspaceButton.Size = New System.Drawing.Size(115, 115)
+        Me.BackspaceButton.TabIndex = 16
+        Me.BackspaceButton.Text = "<"
         '
-        'Button18
+        'NineButton
         '
-        Me.Button18.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button18.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button18.ForeColor = System.Drawing.Color.White
-        Me.Button18.Location = New System.Drawing.Point(246, 308)
-        Me.Button18.Name = "Button18"
-        Me.Button18.Size = New System.Drawing.Size(115, 115)
-        Me.Button18.TabIndex = 17
-        Me.Button18.Text = "9"
+        Me.NineButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.NineButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.NineButton.ForeColor = System.Drawing.Color.White
+        Me.NineButton.Location = New System.Drawing.Point(246, 308)
+        Me.NineButton.Name = "NineButton"
+        Me.NineButton.Size = New System.Drawing.Size(115, 115)
+        Me.NineButton.TabIndex = 17
+        Me.NineButton.Text = "9"
         '
-        'Button19
+        'SevenButton
         '
-        Me.Button19.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Button19.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button19.ForeColor = System.Drawing.Color.White
-        Me.Button19.Location = New System.Drawing.Point(4, 308)
-        Me.Button19.Name = "Button19"
-        Me.Button19.Size = New System.Drawing.Size(115, 115)
-        Me.Button19.TabIndex = 18
-        Me.Button19.Text = "7"
+        Me.SevenButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.SevenButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.SevenButton.ForeColor = System.Drawing.Color.White
+        Me.SevenButton.Location = New System.Drawing.Point(4, 308)
+        Me.SevenButton.Name = "SevenButton"
+        Me.SevenButton.Size = New System.Drawing.Size(115, 115)
+        Me.SevenButton.TabIndex = 18
+        Me.SevenButton.Text = "7"
         '
-        'Button14
+        'MenuButton
         '
-        Me.Button14.BackColor = System.Drawing.Color.Gray
-        Me.Button14.Font = New System.Drawing.Font("Tahoma", 13.0!, System.Drawing.FontStyle.Regular)
-        Me.Button14.ForeColor = System.Drawing.Color.White
-        Me.Button14.Location = New System.Drawing.Point(246, 187)
-        Me.Button14.Name = "Button14"
-        Me.Button14.Size = New System.Drawing.Size(115, 115)
-        Me.Button14.TabIndex = 20
-        Me.Button14.Text = "Menu"
+        Me.MenuButton.BackColor = System.Drawing.Color.Gray
+        Me.MenuButton.Font = New System.Drawing.Font("Tahoma", 13.0!, System.Drawing.FontStyle.Regular)
+        Me.MenuButton.ForeColor = System.Drawing.Color.White
+        Me.MenuButton.Location = New System.Drawing.Point(246, 187)
+        Me.MenuButton.Name = "MenuButton"
+        Me.MenuButton.Size = New System.Drawing.Size(115, 115)
+        Me.MenuButton.TabIndex = 20
+        Me.MenuButton.Text = "Menu"
         '
-        'Button15
+        'ClearButton
         '
-        Me.Button15.BackColor = System.Drawing.Color.Gray
-        Me.Button15.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button15.ForeColor = System.Drawing.Color.White
-        Me.Button15.Location = New System.Drawing.Point(125, 187)
-        Me.Button15.Name = "Button15"
-        Me.Button15.Size = New System.Drawing.Size(115, 115)
-        Me.Button15.TabIndex = 21
-        Me.Button15.Text = "C"
+        Me.ClearButton.BackColor = System.Drawing.Color.Gray
+        Me.ClearButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.ClearButton.ForeColor = System.Drawing.Color.White
+        Me.ClearButton.Location = New System.Drawing.Point(125, 187)
+        Me.ClearButton.Name = "ClearButton"
+        Me.ClearButton.Size = New System.Drawing.Size(115, 115)
+        Me.ClearButton.TabIndex = 21
+        Me.ClearButton.Text = "C"
         '
-        'Button16
+        'DivideButton
         '
-        Me.Button16.BackColor = System.Drawing.Color.Gray
-        Me.Button16.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
-        Me.Button16.ForeColor = System.Drawing.Color.White
-        Me.Button16.Location = New System.Drawing.Point(362, 187)
-        Me.Button16.Name = "Button16"
-        Me.Button16.Size = New System.Drawing.Size(115, 115)
-        Me.Button16.TabIndex = 22
-        Me.Button16.Text = "/"
+        Me.DivideButton.BackColor = System.Drawing.Color.Gray
+        Me.DivideButton.Font = New System.Drawing.Font("Tahoma", 15.0!, System.Drawing.FontStyle.Regular)
+        Me.DivideButton.ForeColor = System.Drawing.Color.White
+        Me.DivideButton.Location = New System.Drawing.Point(362, 187)
+        Me.DivideButton.Name = "DivideButton"
+        Me.DivideButton.Size = New System.Drawing.Size(115, 115)
+        Me.DivideButton.TabIndex = 22
+        Me.DivideButton.Text = "/"
         '
         'Display
         '
@@ -273,25 +273,25 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(480, 800)
         Me.ControlBox = False
         Me.Controls.Add(Me.Display)
-        Me.Controls.Add(Me.Button16)
-        Me.Controls.Add(Me.Button15)
-        Me.Controls.Add(Me.Button14)
-        Me.Controls.Add(Me.Button19)
-        Me.Controls.Add(Me.Button18)
-        Me.Controls.Add(Me.Button17)
-        Me.Controls.Add(Me.Button13)
-        Me.Controls.Add(Me.Button12)
-        Me.Controls.Add(Me.Button11)
-        Me.Controls.Add(Me.Button10)
-        Me.Controls.Add(Me.Button9)
-        Me.Controls.Add(Me.Button8)
-        Me.Controls.Add(Me.Button7)
-        Me.Controls.Add(Me.Button6)
-        Me.Controls.Add(Me.Button5)
-        Me.Controls.Add(Me.Button4)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.DivideButton)
+        Me.Controls.Add(Me.ClearButton)
+        Me.Controls.Add(Me.MenuButton)
+        Me.Controls.Add(Me.SevenButton)
+        Me.Controls.Add(Me.NineButton)
+        Me.Controls.Add(Me.BackspaceButton)
+        Me.Controls.Add(Me.TimesButton)
+        Me.Controls.Add(Me.MinusButton)
+        Me.Controls.Add(Me.FiveButton)
+        Me.Controls.Add(Me.SixButton)
+        Me.Controls.Add(Me.EightButton)
+        Me.Controls.Add(Me.FourButton)
+        Me.Controls.Add(Me.PlusButton)
+        Me.Controls.Add(Me.ThreeButton)
+        Me.Controls.Add(Me.EqualsButton)
+        Me.Controls.Add(Me.PointButton)
+        Me.Controls.Add(Me.TwoButton)
+        Me.Controls.Add(Me.ZeroButton)
+        Me.Controls.Add(Me.OneButton)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Location = New System.Drawing.Point(0, 0)
@@ -301,25 +301,25 @@ Partial Class Form1
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Button6 As System.Windows.Forms.Button
-    Friend WithEvents Button7 As System.Windows.Forms.Button
-    Friend WithEvents Button8 As System.Windows.Forms.Button
-    Friend WithEvents Button9 As System.Windows.Forms.Button
-    Friend WithEvents Button10 As System.Windows.Forms.Button
-    Friend WithEvents Button11 As System.Windows.Forms.Button
-    Friend WithEvents Button12 As System.Windows.Forms.Button
-    Friend WithEvents Button13 As System.Windows.Forms.Button
-    Friend WithEvents Button17 As System.Windows.Forms.Button
-    Friend WithEvents Button18 As System.Windows.Forms.Button
-    Friend WithEvents Button19 As System.Windows.Forms.Button
-    Friend WithEvents Button14 As System.Windows.Forms.Button
-    Friend WithEvents Button15 As System.Windows.Forms.Button
-    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents OneButton As System.Windows.Forms.Button
+    Friend WithEvents ZeroButton As System.Windows.Forms.Button
+    Friend WithEvents TwoButton As System.Windows.Forms.Button
+    Friend WithEvents PointButton As System.Windows.Forms.Button
+    Friend WithEvents EqualsButton As System.Windows.Forms.Button
+    Friend WithEvents ThreeButton As System.Windows.Forms.Button
+    Friend WithEvents PlusButton As System.Windows.Forms.Button
+    Friend WithEvents FourButton As System.Windows.Forms.Button
+    Friend WithEvents EightButton As System.Windows.Forms.Button
+    Friend WithEvents SixButton As System.Windows.Forms.Button
+    Friend WithEvents FiveButton As System.Windows.Forms.Button
+    Friend WithEvents MinusButton As System.Windows.Forms.Button
+    Friend WithEvents TimesButton As System.Windows.Forms.Button
+    Friend WithEvents BackspaceButton As System.Windows.Forms.Button
+    Friend WithEvents NineButton As System.Windows.Forms.Button
+    Friend WithEvents SevenButton As System.Windows.Forms.Button
+    Friend WithEvents MenuButton As System.Windows.Forms.Button
+    Friend WithEvents ClearButton As System.Windows.Forms.Button
+    Friend WithEvents DivideButton As System.Windows.Forms.Button
     Friend WithEvents Display As System.Windows.Forms.TextBox
 
     Private mainMenu1 As System.Windows.Forms.MainMenu

@@ -14,23 +14,23 @@ Public Class Form1
     ''' When True, the display already has a decimal point, so the "." key is ignored.
     ''' </summary>
     Dim dUsed As Boolean = False
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+    Private Sub MenuButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton.Click
         ' ShowDialog is modal, so this form takes no input until the dialog closes.
         CMenu.ShowDialog()
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+    Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
         ' Clear leaves opN and opO untouched, so a later = still applies the last operator.
         Display.Text = "0"
         dUsed = False
         rint = False
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+    Private Sub BackspaceButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackspaceButton.Click
         Try
-            ' This is backspace. Any text of one character or less falls to the Else branch and
-            ' becomes "0". Dropping a trailing "." also clears dUsed so a point can be typed
-            ' again. For example, "12." becomes "12" and "7" becomes "0".
+            ' Any text of one character or less falls to the Else branch and becomes "0". Dropping
+            ' a trailing "." also clears dUsed so a point can be typed again. For example, "12."
+            ' becomes "12" and "7" becomes "0".
             If Display.Text <> "" And Display.Text <> "." And Display.Text <> "0" And Display.Text <> "1" And Display.Text <> "2" And Display.Text <> "3" And Display.Text <> "4" And Display.Text <> "5" And Display.Text <> "6" And Display.Text <> "7" And Display.Text <> "8" And Display.Text <> "9" And Display.Text.EndsWith(".") Then
                 Display.Text = Display.Text.Substring(0, Display.Text.Length - 1)
                 dUsed = False
@@ -46,7 +46,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub OneButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OneButton.Click
         ' A lone "0" is replaced rather than appended, so numbers never gain a leading zero.
         If rint = True Then
             Display.Text = "1"
@@ -60,7 +60,7 @@ Public Class Form1
         rint = False
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub TwoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwoButton.Click
         If rint = True Then
             Display.Text = "2"
         Else
@@ -73,7 +73,7 @@ Public Class Form1
         rint = False
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub ThreeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThreeButton.Click
         If rint = True Then
             Display.Text = "3"
         Else
@@ -86,7 +86,7 @@ Public Class Form1
         rint = False
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub ZeroButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZeroButton.Click
         If rint = True Then
             Display.Text = "0"
         Else
@@ -99,7 +99,7 @@ Public Class Form1
         rint = False
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+    Private Sub FourButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourButton.Click
         If rint = True Then
             Display.Text = "4"
         Else
@@ -112,7 +112,7 @@ Public Class Form1
         rint = False
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+    Private Sub FiveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FiveButton.Click
         If rint = True Then
             Display.Text = "5"
         Else
@@ -125,7 +125,7 @@ Public Class Form1
         rint = False
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+    Private Sub SixButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SixButton.Click
         If rint = True Then
             Display.Text = "6"
         Else
@@ -138,7 +138,7 @@ Public Class Form1
         rint = False
     End Sub
 
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+    Private Sub SevenButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SevenButton.Click
         If rint = True Then
             Display.Text = "7"
         Else
@@ -151,7 +151,7 @@ Public Class Form1
         rint = False
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+    Private Sub EightButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EightButton.Click
         If rint = True Then
             Display.Text = "8"
         Else
@@ -164,7 +164,7 @@ Public Class Form1
         rint = False
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+    Private Sub NineButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NineButton.Click
         If rint = True Then
             Display.Text = "9"
         Else
@@ -177,7 +177,7 @@ Public Class Form1
         rint = False
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub PointButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PointButton.Click
         If dUsed = True Then
         Else
             If rint = True Then
@@ -190,7 +190,7 @@ Public Class Form1
         rint = False
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    Private Sub PlusButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlusButton.Click
         ' Only one pending operation is kept. Another operator key overwrites opN and opO with the
         ' current display.
         opN = Display.Text
@@ -199,7 +199,7 @@ Public Class Form1
         dUsed = False
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub EqualsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EqualsButton.Click
         Try
             ' The display is the right operand and opN is the left one. Until an operator is
             ' pressed, opN still holds "N", which CDec cannot convert, so = shows the error
@@ -229,7 +229,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+    Private Sub MinusButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinusButton.Click
         opN = Display.Text
         opO = "-"
         rint = True
@@ -237,14 +237,14 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+    Private Sub TimesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimesButton.Click
         opN = Display.Text
         opO = "*"
         rint = True
         dUsed = False
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+    Private Sub DivideButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DivideButton.Click
         opN = Display.Text
         opO = "/"
         rint = True
