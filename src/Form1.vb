@@ -9,7 +9,7 @@ Public Class Form1
     ''' <summary>
     ''' When True, the next digit replaces the display instead of appending to it.
     ''' </summary>
-    Dim rint As Boolean = False
+    Dim replaceDisplay As Boolean = False
     ''' <summary>
     ''' When True, the display already has a decimal point, so the "." key is ignored.
     ''' </summary>
@@ -23,7 +23,7 @@ Public Class Form1
         ' Clear leaves opN and opO untouched, so a later = still applies the last operator.
         Display.Text = "0"
         dUsed = False
-        rint = False
+        replaceDisplay = False
     End Sub
 
     Private Sub BackspaceButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackspaceButton.Click
@@ -38,7 +38,7 @@ Public Class Form1
                 Display.Text = Display.Text.Substring(0, Display.Text.Length - 1)
             Else
                 Display.Text = "0"
-                rint = False
+                replaceDisplay = False
                 dUsed = False
             End If
         Catch Ex As Exception
@@ -48,7 +48,7 @@ Public Class Form1
 
     Private Sub OneButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OneButton.Click
         ' A lone "0" is replaced rather than appended, so numbers never gain a leading zero.
-        If rint = True Then
+        If replaceDisplay = True Then
             Display.Text = "1"
         Else
             If Display.Text = "0" Then
@@ -57,11 +57,11 @@ Public Class Form1
                 Display.Text = Display.Text + "1"
             End If
         End If
-        rint = False
+        replaceDisplay = False
     End Sub
 
     Private Sub TwoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwoButton.Click
-        If rint = True Then
+        If replaceDisplay = True Then
             Display.Text = "2"
         Else
             If Display.Text = "0" Then
@@ -70,11 +70,11 @@ Public Class Form1
                 Display.Text = Display.Text + "2"
             End If
         End If
-        rint = False
+        replaceDisplay = False
     End Sub
 
     Private Sub ThreeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThreeButton.Click
-        If rint = True Then
+        If replaceDisplay = True Then
             Display.Text = "3"
         Else
             If Display.Text = "0" Then
@@ -83,11 +83,11 @@ Public Class Form1
                 Display.Text = Display.Text + "3"
             End If
         End If
-        rint = False
+        replaceDisplay = False
     End Sub
 
     Private Sub ZeroButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZeroButton.Click
-        If rint = True Then
+        If replaceDisplay = True Then
             Display.Text = "0"
         Else
             If Display.Text = "0" Then
@@ -96,11 +96,11 @@ Public Class Form1
                 Display.Text = Display.Text + "0"
             End If
         End If
-        rint = False
+        replaceDisplay = False
     End Sub
 
     Private Sub FourButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourButton.Click
-        If rint = True Then
+        If replaceDisplay = True Then
             Display.Text = "4"
         Else
             If Display.Text = "0" Then
@@ -109,11 +109,11 @@ Public Class Form1
                 Display.Text = Display.Text + "4"
             End If
         End If
-        rint = False
+        replaceDisplay = False
     End Sub
 
     Private Sub FiveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FiveButton.Click
-        If rint = True Then
+        If replaceDisplay = True Then
             Display.Text = "5"
         Else
             If Display.Text = "0" Then
@@ -122,11 +122,11 @@ Public Class Form1
                 Display.Text = Display.Text + "5"
             End If
         End If
-        rint = False
+        replaceDisplay = False
     End Sub
 
     Private Sub SixButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SixButton.Click
-        If rint = True Then
+        If replaceDisplay = True Then
             Display.Text = "6"
         Else
             If Display.Text = "0" Then
@@ -135,11 +135,11 @@ Public Class Form1
                 Display.Text = Display.Text + "6"
             End If
         End If
-        rint = False
+        replaceDisplay = False
     End Sub
 
     Private Sub SevenButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SevenButton.Click
-        If rint = True Then
+        If replaceDisplay = True Then
             Display.Text = "7"
         Else
             If Display.Text = "0" Then
@@ -148,11 +148,11 @@ Public Class Form1
                 Display.Text = Display.Text + "7"
             End If
         End If
-        rint = False
+        replaceDisplay = False
     End Sub
 
     Private Sub EightButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EightButton.Click
-        If rint = True Then
+        If replaceDisplay = True Then
             Display.Text = "8"
         Else
             If Display.Text = "0" Then
@@ -161,11 +161,11 @@ Public Class Form1
                 Display.Text = Display.Text + "8"
             End If
         End If
-        rint = False
+        replaceDisplay = False
     End Sub
 
     Private Sub NineButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NineButton.Click
-        If rint = True Then
+        If replaceDisplay = True Then
             Display.Text = "9"
         Else
             If Display.Text = "0" Then
@@ -174,20 +174,20 @@ Public Class Form1
                 Display.Text = Display.Text + "9"
             End If
         End If
-        rint = False
+        replaceDisplay = False
     End Sub
 
     Private Sub PointButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PointButton.Click
         If dUsed = True Then
         Else
-            If rint = True Then
+            If replaceDisplay = True Then
                 Display.Text = "."
             Else
                 Display.Text = Display.Text + "."
             End If
         End If
         dUsed = True
-        rint = False
+        replaceDisplay = False
     End Sub
 
     Private Sub PlusButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlusButton.Click
@@ -195,7 +195,7 @@ Public Class Form1
         ' current display.
         opN = Display.Text
         opO = "+"
-        rint = True
+        replaceDisplay = True
         dUsed = False
     End Sub
 
@@ -210,18 +210,18 @@ Public Class Form1
                 ' The Decimal result is implicitly converted back to text for the display. For
                 ' example, opN "10", operator "-" and display "4" give "6".
                 Display.Text = inp2 + inp1
-                rint = True
+                replaceDisplay = True
             ElseIf opO = "-" Then
                 Display.Text = inp2 - inp1
-                rint = True
+                replaceDisplay = True
             ElseIf opO = "*" Then
                 Display.Text = inp2 * inp1
-                rint = True
+                replaceDisplay = True
             ElseIf opO = "/" Then
                 ' Decimal division by zero throws, as does any overflow, so both end in the Catch
                 ' below.
                 Display.Text = inp2 / inp1
-                rint = True
+                replaceDisplay = True
             End If
             dUsed = False
         Catch ex As Exception
@@ -232,7 +232,7 @@ Public Class Form1
     Private Sub MinusButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinusButton.Click
         opN = Display.Text
         opO = "-"
-        rint = True
+        replaceDisplay = True
         dUsed = False
 
     End Sub
@@ -240,14 +240,14 @@ Public Class Form1
     Private Sub TimesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimesButton.Click
         opN = Display.Text
         opO = "*"
-        rint = True
+        replaceDisplay = True
         dUsed = False
     End Sub
 
     Private Sub DivideButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DivideButton.Click
         opN = Display.Text
         opO = "/"
-        rint = True
+        replaceDisplay = True
         dUsed = False
     End Sub
 End Class
