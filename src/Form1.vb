@@ -208,7 +208,7 @@ Public Class Form1
             Dim inp2 As Decimal = CDec(opN)
             If opO = "+" Then
                 ' The Decimal result is implicitly converted back to text for the display. For
-                ' example, opN "10", operator "-" and display "4" give "6".
+                ' example, opN "10", operator "+" and display "4" give "14".
                 Display.Text = inp2 + inp1
                 replaceDisplay = True
             ElseIf opO = "-" Then
